@@ -50,6 +50,16 @@ Public Class Form2
     End Sub
 
     ''' <summary>
+    ''' Loads a face as a 32-bit ARGB copy. Under Mono, MakeTransparent turns the key colour of a
+    ''' 24-bit image, such as a bmp or jpg, opaque white instead of clear; on the copy it works.
+    ''' </summary>
+    Private Shared Function LoadFace(ByVal path As String) As Bitmap
+        Using loaded As New Bitmap(path)
+            Return New Bitmap(loaded)
+        End Using
+    End Function
+
+    ''' <summary>
     ''' Draws in layers each tick: the menu, then the selection frame, then each filled slot's
     ''' portrait, then its icons on top.
     ''' </summary>
@@ -72,7 +82,7 @@ Public Class Form2
         ' An empty path leaves the slot undrawn. The file is read again on every tick, so changes
         ' to it show within 800 ms.
         If LoadPic1 <> "" Then
-            Dim bmp1C As Bitmap = New Bitmap(LoadPic1)
+            Dim bmp1C As Bitmap = LoadFace(LoadPic1)
             bmp1C.MakeTransparent(Color.Blue)
 
             Dim g1C As Graphics = PictureBox1.CreateGraphics
@@ -117,7 +127,7 @@ Public Class Form2
 
         ' Slots 2 to 6 repeat slot 1 exactly; their boxes sit 76 px apart.
         If LoadPic2 <> "" Then
-            Dim bmp2C As Bitmap = New Bitmap(LoadPic2)
+            Dim bmp2C As Bitmap = LoadFace(LoadPic2)
             bmp2C.MakeTransparent(Color.Blue)
 
             Dim g2C As Graphics = PictureBox2.CreateGraphics
@@ -157,7 +167,7 @@ Public Class Form2
         End If
 
         If LoadPic3 <> "" Then
-            Dim bmp3C As Bitmap = New Bitmap(LoadPic3)
+            Dim bmp3C As Bitmap = LoadFace(LoadPic3)
             bmp3C.MakeTransparent(Color.Blue)
 
             Dim g3C As Graphics = PictureBox3.CreateGraphics
@@ -197,7 +207,7 @@ Public Class Form2
         End If
 
         If LoadPic4 <> "" Then
-            Dim bmp4C As Bitmap = New Bitmap(LoadPic4)
+            Dim bmp4C As Bitmap = LoadFace(LoadPic4)
             bmp4C.MakeTransparent(Color.Blue)
 
             Dim g4C As Graphics = PictureBox4.CreateGraphics
@@ -237,7 +247,7 @@ Public Class Form2
         End If
 
         If LoadPic5 <> "" Then
-            Dim bmp5C As Bitmap = New Bitmap(LoadPic5)
+            Dim bmp5C As Bitmap = LoadFace(LoadPic5)
             bmp5C.MakeTransparent(Color.Blue)
 
             Dim g5C As Graphics = PictureBox5.CreateGraphics
@@ -277,7 +287,7 @@ Public Class Form2
         End If
 
         If LoadPic6 <> "" Then
-            Dim bmp6C As Bitmap = New Bitmap(LoadPic6)
+            Dim bmp6C As Bitmap = LoadFace(LoadPic6)
             bmp6C.MakeTransparent(Color.Blue)
 
             Dim g6C As Graphics = PictureBox6.CreateGraphics
