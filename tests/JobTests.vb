@@ -1,7 +1,7 @@
 ''' <summary>
 ''' One test for each job of the program, through the forms that My.Application started. Each
-''' test puts back the settings it changed, so that the start's own settings stay in place. No test closes Form2: its Disposed handler ends the
-''' process.
+''' test puts back the settings it changed, so that the start's own settings stay in place. No
+''' test closes Form2: its Disposed handler ends the process.
 ''' </summary>
 Public Class JobTests
 
