@@ -28,8 +28,9 @@ Public Class Form1
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_BGRoad.Click
         If CheckBox1.Checked = True Then
-            ' The old background is dropped before the dialog opens, so it is gone even if no file
-            ' is loaded.
+            ' The old background is disposed, which releases its file, and dropped before the
+            ' dialog opens, so it is gone even if no file is loaded.
+            If Form2.BackgroundImage IsNot Nothing Then Form2.BackgroundImage.Dispose()
             Form2.BackgroundImage = Nothing
             OpenFileDialog2.ShowDialog()
             ' After a cancel, FileName still holds the previous pick, so that file is loaded
@@ -127,11 +128,11 @@ Public Class Form1
     End Sub
 
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
-        ' The dialog is shared by all six buttons, so a cancel leaves FileName unchanged and
-        ' LoadPic1 is not set. A pick equal to the last pick from any button is treated the same
-        ' way.
+        ' The dialog is shared by all six buttons. A cancel leaves FileName unchanged, equal to
+        ' BeforeLoad, so LoadPic1 is not set. A pick clears BeforeLoad, so even the file last picked
+        ' by another button is set.
         BeforeLoad = OpenFileDialog1.FileName
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then BeforeLoad = Nothing
         ' The face is cleared even when the dialog was cancelled.
         Form2.PictureBox1.Image = Nothing
         If OpenFileDialog1.FileName <> BeforeLoad Then
@@ -141,7 +142,7 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         BeforeLoad = OpenFileDialog1.FileName
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then BeforeLoad = Nothing
         Form2.PictureBox2.Image = Nothing
         If OpenFileDialog1.FileName <> BeforeLoad Then
             LoadPic2 = OpenFileDialog1.FileName
@@ -150,7 +151,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         BeforeLoad = OpenFileDialog1.FileName
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then BeforeLoad = Nothing
         Form2.PictureBox3.Image = Nothing
         If OpenFileDialog1.FileName <> BeforeLoad Then
             LoadPic3 = OpenFileDialog1.FileName
@@ -159,7 +160,7 @@ Public Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         BeforeLoad = OpenFileDialog1.FileName
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then BeforeLoad = Nothing
         Form2.PictureBox4.Image = Nothing
         If OpenFileDialog1.FileName <> BeforeLoad Then
             LoadPic4 = OpenFileDialog1.FileName
@@ -168,7 +169,7 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         BeforeLoad = OpenFileDialog1.FileName
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then BeforeLoad = Nothing
         Form2.PictureBox5.Image = Nothing
         If OpenFileDialog1.FileName <> BeforeLoad Then
             LoadPic5 = OpenFileDialog1.FileName
@@ -177,7 +178,7 @@ Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         BeforeLoad = OpenFileDialog1.FileName
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then BeforeLoad = Nothing
         Form2.PictureBox6.Image = Nothing
         If OpenFileDialog1.FileName <> BeforeLoad Then
             LoadPic6 = OpenFileDialog1.FileName

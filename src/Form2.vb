@@ -4,8 +4,11 @@ Public Class Form2
         If Form1.CheckBox1.Checked = True Then
             ' Nothing is loaded until a file has been picked in Form1's second dialog.
             If Form1.OpenFileDialog2.FileName <> Nothing Then
-                ' Image.FromFile keeps the chosen file open for as long as the image is in use.
+                ' Image.FromFile keeps the chosen file open for as long as the image is in use, so
+                ' the image it replaces is disposed.
+                Dim replaced As Image = Me.BackgroundImage
                 Me.BackgroundImage = Image.FromFile(Form1.OpenFileDialog2.FileName)
+                If replaced IsNot Nothing Then replaced.Dispose()
             End If
         End If
     End Sub

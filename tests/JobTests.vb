@@ -89,6 +89,30 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub LoadButtonsSetTheirSlotsEvenToTheSameFileAndCancelSetsNone()
+        ' A png name keeps the file out of the dialog's list, which at first shows only bmp files.
+        Dim path As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "face.png")
+        IO.File.Move(Program.WriteImage(Face), path)
+        Program.Run(Sub()
+                        Program.PickFile(path)
+                        Program.ClickOn(Forms.Form1.button1)
+                        Program.PickFile(path)
+                        Program.ClickOn(Forms.Form1.Button4)
+                        Program.PickFile(Nothing)
+                        Program.ClickOn(Forms.Form1.Button2)
+                    End Sub)
+        Program.WaitForTicks()
+        Program.Run(Sub()
+                        Assert.Equal(Face.ToArgb(), Program.ScreenColor(Forms.Form2.PictureBox1, 40, 10).ToArgb())
+                        Assert.Equal(Face.ToArgb(), Program.ScreenColor(Forms.Form2.PictureBox4, 40, 10).ToArgb())
+                        Assert.Equal(Forms.Form2.BackColor.ToArgb(), Program.ScreenColor(Forms.Form2.PictureBox2, 40, 10).ToArgb())
+                        Forms.Form1.OpenFileDialog1.FileName = ""
+                    End Sub)
+        Module1.LoadPic1 = Nothing
+        Module1.LoadPic4 = Nothing
+    End Sub
+
+    <Fact>
     Public Sub IconsAreDrawnOverFacesOnlyWhileCheckBox2IsChecked()
         Module1.LoadPic2 = Program.WriteImage(Face)
         Program.WaitForTicks()

@@ -48,6 +48,30 @@ Friend NotInheritable Class Program
     End Sub
 
     ''' <summary>
+    ''' Answers the file dialog that the step opens next as a user does: types the path, or presses
+    ''' Cancel for Nothing. Mono's dialog can hang when it closes while it still makes thumbnails
+    ''' of the bmp files it lists, so the path should lie in a folder that holds no bmp.
+    ''' </summary>
+    Public Shared Sub PickFile(ByVal path As String)
+        Dim wait As New Timer With {.Interval = 300}
+        AddHandler wait.Tick, Sub()
+                                  For Each dialog As Form In Application.OpenForms
+                                      If dialog.Modal AndAlso dialog.Visible Then
+                                          wait.Dispose()
+                                          If path Is Nothing Then
+                                              dialog.CancelButton.PerformClick()
+                                          Else
+                                              dialog.ActiveControl.Text = path
+                                              dialog.AcceptButton.PerformClick()
+                                          End If
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        wait.Start()
+    End Sub
+
+    ''' <summary>
     ''' Writes a 24-bit bmp, the dialogs' first file type, of 52x48, the size of a slot, whose left
     ''' half is pure blue and right half the given colour, and returns its path.
     ''' </summary>
