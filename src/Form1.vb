@@ -26,7 +26,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_BGRoad.Click
+    Private Sub Button_BGRoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_BGRoad.Click
         If CheckBox1.Checked = True Then
             ' The old background is disposed, which releases its file, and dropped before the
             ' dialog opens, so it is gone even if no file is loaded.
