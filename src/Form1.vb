@@ -60,7 +60,7 @@ Public Class Form1
 
     Private Sub Form1_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
         ' Keeps Form2 directly above this window, overlapping by one pixel. With this form at Y
-        ' 500 and Form2 300 high, Form2 goes to Y 201.
+        ' 500 and Form2 272 high, Form2 goes to Y 229.
         Form2.Location = New Point(Me.Location.X, Me.Location.Y - Form2.Size.Height + 1)
     End Sub
 
